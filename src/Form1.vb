@@ -24,10 +24,10 @@ Public Class Form1
 
     '単語帳読み込み用
     Dim TangoDic As String '読み込んだ単語帳の中身を入れる変数
-    Dim Tango() As String     '単語を入れる配列
-    Dim Hinshi() As String    '品詞を入れる配列
-    Dim Imi() As String       '意味を入れる配列
-    Dim Memo() As String      '関連語句を入れる配列
+    Dim Tango(200) As String  '単語を入れる配列
+    Dim Hinshi(200) As String '品詞を入れる配列
+    Dim Imi(200) As String    '意味を入れる配列
+    Dim Memo(200) As String   '関連語句を入れる配列
 
     '設定情報用
     Dim MyFontName1 As String '設定ファイルから読み込んだフォント
@@ -80,7 +80,7 @@ Public Class Form1
 
     Private Sub 設定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 設定.Click
 
-        Call HyoujiKesu()
+        Call Kakinaoshi()
 
         '設定情報の変更画面を表示する
         Form2.ShowDialog()
@@ -156,8 +156,8 @@ Public Class Form1
             Dim split As String()
             ReDim split(4)
 
-            ' Each array gets 200 spare slots past the line count, so 追加 can write at index ListSu
-            ' without resizing. For example, 50 lines gives indices 0 to 250.
+            ' Each array gets 200 spare slots past the line count, and 追加 keeps 200 past ListSu.
+            ' For example, 50 lines gives indices 0 to 250.
             ReDim Tango(lineSu + 200)  '単語の入れる配列（余裕を持って200を足しておく）
             ReDim Hinshi(lineSu + 200) '品詞を入れる配列
             ReDim Imi(lineSu + 200)    '意味を入れる配列
@@ -165,7 +165,7 @@ Public Class Form1
 
             '読み込むファイルが存在しないとException発生
 
-            Dim file As New System.IO.StreamReader(MyFileName, System.Text.Encoding.GetEncoding(65001))
+            Using file As New System.IO.StreamReader(MyFileName, System.Text.Encoding.GetEncoding(65001))
             '読み込みたいファイルの内容をすべて読み込む
 
             ListSu = 0
@@ -173,10 +173,9 @@ Public Class Form1
 
                 '区切り文字｜で分割する
                 line3 = file.ReadLine '1行ずつ読み込み、変数に代入
-                ' Each line must hold at least four |-separated fields. A shorter line throws
-                ' here, the empty Catch swallows it, and loading stops without refreshing the
-                ' list.
+                ' A line with fewer than four |-separated fields gets the missing ones as Nothing.
                 split = line3.Split("|") '｜で分割する
+                ReDim Preserve split(3)
                 Tango(ListSu) = split(0)
                 Hinshi(ListSu) = split(1)
                 Imi(ListSu) = split(2)
@@ -190,7 +189,7 @@ Public Class Form1
 
             Loop
 
-            file.Close()
+            End Using
 
             Call ListHyoji()
 
@@ -289,6 +288,7 @@ Public Class Form1
         End If
 
         'エラーが無ければ画面へセット
+        ReDim Preserve Tango(ListSu + 200), Hinshi(ListSu + 200), Imi(ListSu + 200), Memo(ListSu + 200)
         Tango(ListSu) = TextBox1.Text
         Hinshi(ListSu) = ComboBox1.Text
         Imi(ListSu) = TextBox3.Text

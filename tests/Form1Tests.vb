@@ -11,7 +11,8 @@ Public Class Form1Tests
         Directory.CreateDirectory(dir)
         File.WriteAllLines(Path.Combine(dir, "Tangocho.ini"), ini)
         File.WriteAllLines(Path.Combine(dir, "品詞.csv"), {"名詞", "動詞"})
-        File.WriteAllLines(Path.Combine(dir, "words.txt"), {"apple|名詞|りんご|a@@b", "run|動詞|走る|", "cat|名詞|ねこ|"})
+        ' cat's line leaves out the empty notes field and its bar.
+        File.WriteAllLines(Path.Combine(dir, "words.txt"), {"apple|名詞|りんご|a@@b", "run|動詞|走る|", "cat|名詞|ねこ"})
         Directory.SetCurrentDirectory(dir)
         form = New Form1()
         form.Show()
@@ -46,6 +47,13 @@ Public Class Form1Tests
     Private Function Answer(button As Button, result As DialogResult) As Boolean
         Return Answer(button, Sub(f) f.DialogResult = result)
     End Function
+
+    ' Opens a new Form1, as starting the program again does.
+    Private Sub Reopen()
+        form.Dispose()
+        form = New Form1()
+        form.Show()
+    End Sub
 
     Private Function Words() As String()
         Return form.ListBox2.Items.Cast(Of String).ToArray()
@@ -85,6 +93,16 @@ Public Class Form1Tests
         Assert.False(Answer(form.追加, DialogResult.OK))
         Assert.Equal({"dog", "cat", "run", "apple"}, Words())
         Assert.Equal("/4", form.Label2.Text)
+        File.Delete(Path.Combine(dir, "words.txt"))
+        Reopen()
+        form.単語編集.PerformClick()
+        ' BeginUpdate only spares drawing the list after each of the 202 adds.
+        form.ListBox2.BeginUpdate()
+        For n = 1 To 202
+            form.TextBox1.Text = "w" & n
+            form.追加.PerformClick()
+        Next
+        Assert.Equal("/202", form.Label2.Text)
     End Sub
 
     <Fact>
@@ -114,6 +132,11 @@ Public Class Form1Tests
         form.Button5.PerformClick()
         Assert.False(form.TextBox1.Visible)
         Assert.False(form.Button4.Visible)
+        File.Delete(Path.Combine(dir, "words.txt"))
+        Reopen()
+        form.テスト.PerformClick()
+        form.Button4.PerformClick()
+        Assert.Equal("", form.TextBox3.Text)
     End Sub
 
     <Fact>
@@ -177,9 +200,7 @@ Public Class Form1Tests
         form.中止.PerformClick()
         Assert.Equal("dog|名詞|いぬ@@犬|x", Saved().Last())
         Assert.False(form.TextBox1.Visible Or form.ListBox2.Visible Or form.追加.Visible)
-        form.Dispose()
-        form = New Form1()
-        form.Show()
+        Reopen()
         Edit("dog")
         form.Button1.PerformClick()
         Assert.Equal("いぬ" & vbCrLf & "犬", form.TextBox3.Text)
@@ -211,14 +232,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SettingsCancelLeavesTangochoIniAsItWas()
+    Public Sub SettingsCancelLeavesTangochoIniAsItWasAndKeepsUnsavedWords()
+        Edit("dog")
+        form.追加.PerformClick()
         Assert.True(Answer(form.設定, Sub(f)
                                         Dim settings = CType(f, Form2)
                                         settings.TextBox3.Text = "other.txt"
                                         settings.キャンセル.PerformClick()
                                     End Sub))
         Assert.Equal(ini, File.ReadAllLines("Tangocho.ini"))
-        Assert.Equal({"cat", "run", "apple"}, Words())
+        Assert.Equal({"dog", "cat", "run", "apple"}, Words())
     End Sub
 
     <Fact>
@@ -228,8 +251,7 @@ Public Class Form1Tests
         form.ButtonEnd.PerformClick()
         Assert.True(form.IsDisposed)
         Assert.Equal("dog|名詞||", Saved().Last())
-        form = New Form1()
-        form.Show()
+        Reopen()
         Edit("emu")
         form.追加.PerformClick()
         form.Close()
