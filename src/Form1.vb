@@ -165,7 +165,7 @@ Public Class Form1
 
             '読み込むファイルが存在しないとException発生
 
-            Using file As New System.IO.StreamReader(MyFileName, System.Text.Encoding.GetEncoding(65001))
+            Using file As New System.IO.StreamReader(MyFileName, System.Text.Encoding.UTF8)
             '読み込みたいファイルの内容をすべて読み込む
 
             ListSu = 0
@@ -446,7 +446,7 @@ Kuria:
         'データの書き替え
         If Henko = 1 Then
             ' False overwrites the file. It uses the same UTF-8 encoding as loading.
-            Dim file As New StreamWriter(MyFileName, False, System.Text.Encoding.GetEncoding(65001))
+            Dim file As New StreamWriter(MyFileName, False, System.Text.Encoding.UTF8)
             Dim n As Integer
             For n = 0 To ListSu - 1
 
