@@ -50,7 +50,7 @@ Public Class Form1
     '*******************************************************************************************************
     '単語編集ボタンを押した時の
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 単語編集.Click
+    Private Sub 単語編集_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 単語編集.Click
 
         Call HyoujiKesu()
 
@@ -406,7 +406,7 @@ Kuria:
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim i As Integer
 
         If TextBox1.Text = "" Then
