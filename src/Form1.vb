@@ -23,7 +23,6 @@ Public Class Form1
     Dim line(20) As String
 
     '単語帳読み込み用
-    Dim TangoDic As String '読み込んだ単語帳の中身を入れる変数
     Dim Tango(200) As String  '単語を入れる配列
     Dim Hinshi(200) As String '品詞を入れる配列
     Dim Imi(200) As String    '意味を入れる配列
@@ -154,7 +153,6 @@ Public Class Form1
             file3.Close()
 
             Dim split As String()
-            ReDim split(4)
 
             ' Each array gets 200 spare slots past the line count, and 追加 keeps 200 past ListSu.
             ' For example, 50 lines gives indices 0 to 250.
@@ -205,8 +203,6 @@ Public Class Form1
 
 
         '********************************************************************************************************
-        Dim idx As Integer = 0
-        Dim mFileName As String = ""
 
         'ComboBoxに書き込む
 
